@@ -23,8 +23,8 @@ Public Class Form1
     Dim number As Integer
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim max As Integer = c(0)
-        Dim min As Integer = c(0)
+        Dim max As Integer = c(n)
+        Dim min As Integer = c(n)
         For i As Integer = 1 To n Step 1
             If c(i) > max Then
                 max = c(i)

@@ -70,6 +70,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ShowMaxMinNodShowsLargestAndSmallestDegree()
+        Using f = Graph(5, {1, 2}, {1, 3}, {2, 3}, {3, 4}, {4, 5})
+            Press(f, "Button2")
+            Press(f, "Button1")
+            Assert.Equal({"3", "1"}, Lines(f, "ListBox2"))
+        End Using
+        Using f = Open("abc")
+            Press(f, "Button2")
+            Press(f, "Button1")
+            Assert.Equal({"0", "0"}, Lines(f, "ListBox2"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BacktrackingColouring()
         Using f = Kite()
             Press(f, "Button3")
