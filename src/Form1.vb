@@ -21,6 +21,7 @@ Public Class Form1
     Dim mem As Integer
     Dim s As New Queue
     Dim number As Integer
+    Dim found As Boolean
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim max As Integer = c(n)
@@ -38,7 +39,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ListBox1.Text = ""
+        ListBox1.Items.Clear()
 
         'این کار برای بر قرار سازی تقارن ماتریکس 
         'است 
@@ -62,14 +63,14 @@ Public Class Form1
 
 
         For i As Integer = 1 To n Step 1
-            ' The leading "0" puts neighbour digits from index 1. Neighbours are joined without a
-            ' separator, so for node 1 with neighbours 2 and 4, b(1) = "024".
+            ' The leading "0" puts neighbours from index 1 of the split. Neighbours are joined with a
+            ' space, so for node 1 with neighbours 2 and 4, b(1) = "0 2 4".
             Dim h As String = "0"
             Dim l As Integer = 0
             For j As Integer = 1 To n Step 1
                 If a(i, j) <> 0 Then
                     l = l + 1
-                    h = h & j.ToString
+                    h = h & " " & j.ToString
 
 
                 End If
@@ -85,23 +86,22 @@ Public Class Form1
             ListBox1.Items.Add("sum of column nods " & i & "=" & c(i).ToString)
 
 
-            For j As Integer = 1 To b(i).Length - 1 Step +1
+            For j As Integer = 1 To b(i).Split(" "c).Length - 1 Step +1
 
 
-                ListBox1.Items.Add(b(i)(j))
+                ListBox1.Items.Add(b(i).Split(" "c)(j))
 
             Next
         Next
         Dim f(n) As Integer
+        m = 1
 
         For i As Integer = 1 To b.Length - 1 Step +1
 
-            For j As Integer = 1 To b(i).Length - 1 Step +1
+            For j As Integer = 1 To b(i).Split(" "c).Length - 1 Step +1
 
-                If f(Val(b(i)(j))) <> 0 Then
+                If f(Val(b(i).Split(" "c)(j))) <> 0 Then
 
-                    ' m is a field starting at 1 and is not reset here, so its count carries over
-                    ' between clicks.
                     m += 1
 
                 End If
@@ -133,11 +133,11 @@ Public Class Form1
 
         For i As Integer = 1 To n
             For j As Integer = 1 To n
-                ' Each upper entry is copied to its mirror below the diagonal and then cleared, so
+                ' Each upper entry is folded into its mirror below the diagonal and then cleared, so
                 ' the checks only need earlier-numbered nodes.
                 If i <> j And i < j Then
                     ListBox4.Items.Add(i & "and" & j)
-                    a(j, i) = a(i, j)
+                    a(j, i) = a(i, j) Or a(j, i)
                     a(i, j) = 0
                     ListBox5.Items.Add(a(j, i))
                 End If
@@ -147,6 +147,7 @@ Public Class Form1
             Next
         Next
 
+        found = False
         coloring1(1)
 
         For i As Integer = 1 To n Step 1
@@ -178,11 +179,13 @@ Public Class Form1
 
         If chncsc1(i) = True Then
             If i = n Then
+                found = True
             Else
                 ' Only colours 1 and 2 are tried for the next node.
                 For color = 1 To 2
                     Vcolor(i + 1) = color
                     coloring1(i + 1)
+                    If found Then Exit For
                 Next
             End If
         Else
@@ -255,7 +258,7 @@ Public Class Form1
             ' Re-created for each node, so colours marked for one node do not carry to the next.
             Dim hhh(n) As Boolean
             For k As Integer = 1 To n
-                If (a(c2(ju), k) = 1) Then
+                If (a(c2(ju), k) = 1 Or a(k, c2(ju)) = 1) Then
 
                     If N1(k) <> 0 Then
                         hhh(N1(k)) = True
@@ -300,7 +303,7 @@ Public Class Form1
         For i As Integer = 1 To n
             For j As Integer = 1 To n
                 If i <> j And i < j Then
-                    a(j, i) = a(i, j)
+                    a(j, i) = a(i, j) Or a(j, i)
                     a(i, j) = 0
                 End If
                 If i = j Then
@@ -315,10 +318,11 @@ Public Class Form1
         For i As Integer = 1 To n
             Dim RAG As Integer = 0
             v = 1
-            ' Only columns below i are counted, because the fold keeps each edge in the lower
-            ' triangle. With edges 1-3 and 2-3, c(3) = 2 and c(1) = 0.
-            While (v < i)
-                If a(i, v) = 1 Then
+            ' The fold keeps each edge in the lower triangle, so edges to lower-numbered nodes are
+            ' in row i and those to higher-numbered nodes in column i. With edges 1-3 and 2-3,
+            ' c(3) = 2 and c(1) = 1.
+            While (v <= n)
+                If a(i, v) = 1 Or a(v, i) = 1 Then
                     RAG += 1
                 End If
                 v += 1
@@ -357,6 +361,7 @@ Public Class Form1
         cna(c2(1)) = 1
         ' The first node in the order already has colour 1; the recursion then tries colours 2 to
         ' 5 for later nodes.
+        found = False
         coloring2(1)
 
         For i As Integer = 1 To n
@@ -373,10 +378,12 @@ Public Class Form1
 
         If chncsc2(c2(i)) = True Then
             If i = n Then
+                found = True
             Else
                 For Col As Integer = 2 To 5 Step 1
                     cna(c2(i + 1)) = Col
                     coloring2(i + 1)
+                    If found Then Exit For
                 Next
             End If
         Else
@@ -385,10 +392,11 @@ Public Class Form1
     Private Function chncsc2(ByVal c As Integer) As Boolean
         Dim i As Integer = 1
         Dim verify As Boolean = True
-        While (i <= c) AndAlso verify = True
-            ' Node c is also compared with itself; the diagonal was cleared above, so a(c, c) is 0
-            ' and never fails the check.
-            If a(c, i) = 1 AndAlso cna(c) = cna(i) Then
+        While (c2(i) <> c) AndAlso verify = True
+            ' Only the nodes before c in the order c2 are checked; they are the ones already
+            ' coloured. The fold keeps each edge below the diagonal, so both a(c, x) and a(x, c)
+            ' are read.
+            If (a(c, c2(i)) = 1 Or a(c2(i), c) = 1) AndAlso cna(c) = cna(c2(i)) Then
                 verify = False
             End If
             i += 1

@@ -27,7 +27,7 @@ Public Class Form1Tests
         b.PerformClick()
     End Sub
 
-    ''' <summary>Opens Form1 for n nodes and marks each edge i-j with i &lt; j, as a user would.</summary>
+    ''' <summary>Opens Form1 for n nodes and marks each edge i-j as given, as a user would.</summary>
     Private Shared Function Graph(ByVal n As Integer, ByVal ParamArray edges As Integer()()) As araye.Form1
         Dim f = Open(n.ToString())
         For Each e In edges
@@ -67,6 +67,14 @@ Public Class Form1Tests
                           "sum of column nods 3=3", "1", "2", "4", "sum of column nods 4=1", "3"}, Lines(f, "ListBox1"))
             Assert.Equal({"1      :      1", "2      :      2", "3      :      4", "4      :      5"}, Lines(f, "ListBox3"))
         End Using
+        Using f = Graph(10, {1, 10}, {2, 10})
+            Press(f, "Button2")
+            Assert.Equal({"sum of column nods 1=1", "10", "sum of column nods 2=1", "10"}, Lines(f, "ListBox1").Take(4))
+            Assert.Equal({"sum of column nods 10=2", "1", "2"}, Lines(f, "ListBox1").Skip(11))
+            Press(f, "Button2")
+            Assert.Equal(Lines(f, "ListBox3").Take(10), Lines(f, "ListBox3").Skip(10))
+            Assert.Equal("10      :      3", Lines(f, "ListBox3")(9))
+        End Using
     End Sub
 
     <Fact>
@@ -85,11 +93,11 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub BacktrackingColouring()
-        Using f = Kite()
+        Using f = Graph(5, {2, 3}, {5, 3}, {4, 5})
             Press(f, "Button3")
-            Assert.Equal({"1and2", "1and3", "1and4", "2and3", "2and4", "3and4"}, Lines(f, "ListBox4"))
-            Assert.Equal({"1", "1", "0", "1", "0", "1"}, Lines(f, "ListBox5"))
-            Assert.Equal({"1:0", "2:2", "3:1", "4:2"}, Lines(f, "ListBox6"))
+            Assert.Equal({"1and2", "1and3", "1and4", "1and5", "2and3", "2and4", "2and5", "3and4", "3and5", "4and5"}, Lines(f, "ListBox4"))
+            Assert.Equal({"0", "0", "0", "0", "1", "0", "0", "0", "1", "1"}, Lines(f, "ListBox5"))
+            Assert.Equal({"1:0", "2:1", "3:2", "4:2", "5:1"}, Lines(f, "ListBox6"))
         End Using
     End Sub
 
@@ -100,6 +108,9 @@ Public Class Form1Tests
             Press(f, "Button4")
             Assert.Equal({"1   :  3", "2   :  2", "3   :  1", "4   :  4"}, Lines(f, "ListBox7"))
             Assert.Equal({"1   :  3", "2   :  2", "3   :  1", "4   :  2"}, Lines(f, "ListBox8"))
+            Press(f, "Button3")
+            Press(f, "Button4")
+            Assert.Equal(Lines(f, "ListBox8").Take(4), Lines(f, "ListBox8").Skip(4))
         End Using
     End Sub
 
@@ -107,7 +118,11 @@ Public Class Form1Tests
     Public Sub ComposedWays()
         Using f = Kite()
             Press(f, "Button5")
-            Assert.Equal({"1   :  5", "2   :  5", "3   :  1", "4   :  5"}, Lines(f, "ListBox9"))
+            Assert.Equal({"1   :  3", "2   :  2", "3   :  1", "4   :  2"}, Lines(f, "ListBox9"))
+        End Using
+        Using f = Graph(4, {1, 2}, {3, 1})
+            Press(f, "Button5")
+            Assert.Equal({"1   :  1", "2   :  2", "3   :  2", "4   :  2"}, Lines(f, "ListBox9"))
         End Using
     End Sub
 End Class
