@@ -148,7 +148,7 @@ Public Class Form1
         Next
 
         found = False
-        coloring1(1)
+        If n > 0 Then coloring1(1)
 
         For i As Integer = 1 To n Step 1
 
@@ -358,11 +358,11 @@ Public Class Form1
         '-----------
 
 
-        cna(c2(1)) = 1
+        If n > 0 Then cna(c2(1)) = 1
         ' The first node in the order already has colour 1; the recursion then tries colours 2 to
         ' 5 for later nodes.
         found = False
-        coloring2(1)
+        If n > 0 Then coloring2(1)
 
         For i As Integer = 1 To n
 

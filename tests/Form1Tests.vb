@@ -99,6 +99,10 @@ Public Class Form1Tests
             Assert.Equal({"0", "0", "0", "0", "1", "0", "0", "0", "1", "1"}, Lines(f, "ListBox5"))
             Assert.Equal({"1:0", "2:1", "3:2", "4:2", "5:1"}, Lines(f, "ListBox6"))
         End Using
+        Using f = Open("abc")
+            Press(f, "Button3")
+            Assert.Empty(Lines(f, "ListBox6"))
+        End Using
     End Sub
 
     <Fact>
@@ -123,6 +127,10 @@ Public Class Form1Tests
         Using f = Graph(4, {1, 2}, {3, 1})
             Press(f, "Button5")
             Assert.Equal({"1   :  1", "2   :  2", "3   :  2", "4   :  2"}, Lines(f, "ListBox9"))
+        End Using
+        Using f = Open("abc")
+            Press(f, "Button5")
+            Assert.Empty(Lines(f, "ListBox9"))
         End Using
     End Sub
 End Class
