@@ -84,12 +84,13 @@ Public Class Form1
 
 
             ListBox1.Items.Add("sum of column nods " & i & "=" & c(i).ToString)
+            Dim neighbours As String() = b(i).Split(" "c)
 
 
-            For j As Integer = 1 To b(i).Split(" "c).Length - 1 Step +1
+            For j As Integer = 1 To neighbours.Length - 1 Step +1
 
 
-                ListBox1.Items.Add(b(i).Split(" "c)(j))
+                ListBox1.Items.Add(neighbours(j))
 
             Next
         Next
@@ -97,10 +98,11 @@ Public Class Form1
         m = 1
 
         For i As Integer = 1 To b.Length - 1 Step +1
+            Dim neighbours As String() = b(i).Split(" "c)
 
-            For j As Integer = 1 To b(i).Split(" "c).Length - 1 Step +1
+            For j As Integer = 1 To neighbours.Length - 1 Step +1
 
-                If f(Val(b(i).Split(" "c)(j))) <> 0 Then
+                If f(Val(neighbours(j))) <> 0 Then
 
                     m += 1
 
@@ -358,11 +360,13 @@ Public Class Form1
         '-----------
 
 
-        If n > 0 Then cna(c2(1)) = 1
-        ' The first node in the order already has colour 1; the recursion then tries colours 2 to
-        ' 5 for later nodes.
         found = False
-        If n > 0 Then coloring2(1)
+        If n > 0 Then
+            cna(c2(1)) = 1
+            ' The first node in the order already has colour 1; the recursion then tries colours 2 to
+            ' 5 for later nodes.
+            coloring2(1)
+        End If
 
         For i As Integer = 1 To n
 
