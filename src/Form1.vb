@@ -179,7 +179,7 @@ Public Class Form1
 
         Dim color As Integer
 
-        If chncsc1(i) = True Then
+        If promising1(i) = True Then
             If i = n Then
                 found = True
             Else
@@ -193,11 +193,11 @@ Public Class Form1
         Else
             color += 1
             Vcolor(i) = color
-            chncsc1(i)
+            promising1(i)
         End If
     End Sub
 
-    Private Function chncsc1(ByVal i As Integer) As Boolean
+    Private Function promising1(ByVal i As Integer) As Boolean
         Dim j As Integer = 1
         Dim verify As Boolean = True
         While j < i AndAlso verify = True
@@ -380,7 +380,7 @@ Public Class Form1
 
     Private Sub coloring2(ByVal i As Integer)
 
-        If chncsc2(c2(i)) = True Then
+        If promising2(c2(i)) = True Then
             If i = n Then
                 found = True
             Else
@@ -393,7 +393,7 @@ Public Class Form1
         Else
         End If
     End Sub
-    Private Function chncsc2(ByVal c As Integer) As Boolean
+    Private Function promising2(ByVal c As Integer) As Boolean
         Dim i As Integer = 1
         Dim verify As Boolean = True
         While (c2(i) <> c) AndAlso verify = True
