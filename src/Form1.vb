@@ -52,9 +52,9 @@ Public Class Form1
         Next
 
 
-        Dim siu As New Stopwatch
+        Dim watch As New Stopwatch
 
-        siu.Start()
+        watch.Start()
 
 
         'آرایه استرینگ قسمت دوم زیر برنامه
@@ -112,9 +112,9 @@ Public Class Form1
             ListBox3.Items.Add(i.ToString & "      :      " & f(i))
 
         Next
-        siu.Stop()
+        watch.Stop()
 
-        TabPage1.Text = siu.ElapsedMilliseconds
+        TabPage1.Text = watch.ElapsedMilliseconds
 
 
     End Sub
@@ -127,9 +127,9 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim sio As New Stopwatch
+        Dim watch As New Stopwatch
 
-        sio.Start()
+        watch.Start()
 
         'در این بخش میخواهم ماتریس مربعی را پایین مثلثی کنم
 
@@ -157,9 +157,9 @@ Public Class Form1
             ListBox6.Items.Add(i & ":" & Vcolor(i))
         Next
 
-        sio.Stop()
+        watch.Stop()
 
-        TabPage2.Text = sio.ElapsedMilliseconds
+        TabPage2.Text = watch.ElapsedMilliseconds
 
     End Sub
 
@@ -211,11 +211,11 @@ Public Class Form1
     End Function
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
-        Dim wer As New Stopwatch
+        Dim watch As New Stopwatch
 
         'بخش اول برنامه در ریختن عناصر ستون در یک آرایه
         'و سورت کردن آن
-        wer.Start()
+        watch.Start()
 
 
         'متغیر های دو بخش اول برنامه 
@@ -294,13 +294,13 @@ Public Class Form1
 
         Next
 
-        wer.Stop()
+        watch.Stop()
 
-        TabPage3.Text = wer.ElapsedMilliseconds
+        TabPage3.Text = watch.ElapsedMilliseconds
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        Dim sia As New Stopwatch
+        Dim watch As New Stopwatch
         'در این بخش میخواهیم این ماتریس را پایین مثلثی کنیم
         For i As Integer = 1 To n
             For j As Integer = 1 To n
@@ -316,7 +316,7 @@ Public Class Form1
         'محاسبه درجه
         Dim v As Integer = 1
         ' Started after the fold, so the time shown leaves it out.
-        sia.Start()
+        watch.Start()
         For i As Integer = 1 To n
             Dim RAG As Integer = 0
             v = 1
@@ -374,8 +374,8 @@ Public Class Form1
         Next
 
 
-        sia.Stop()
-        TabPage4.Text = sia.ElapsedMilliseconds
+        watch.Stop()
+        TabPage4.Text = watch.ElapsedMilliseconds
     End Sub
 
     Private Sub coloring2(ByVal i As Integer)
