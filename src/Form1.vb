@@ -209,7 +209,7 @@ Public Class Form1
         End While
         Return verify
     End Function
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         Dim watch As New Stopwatch
 
@@ -220,7 +220,7 @@ Public Class Form1
 
         'متغیر های دو بخش اول برنامه 
 
-        Dim j As Integer = 0
+        Dim max As Integer = 0
         Dim checked(n) As Boolean
         Dim status As Boolean
         Dim i As Integer = 1
@@ -229,14 +229,14 @@ Public Class Form1
 
         While i <= n
 
-            j = 0
+            max = 0
             Dim idx As Integer = 0
             'در این حلقه میخواهیم ماکزمم را پیدا میکنیم
             For ii As Integer = 1 To n
                 ' With <=, ties go to the highest index. If c was never filled, all degrees are 0
                 ' and the order is n, n-1, ..., 1.
-                If j <= c(ii) And Checked(ii) = False Then
-                    j = c(ii)
+                If max <= c(ii) And checked(ii) = False Then
+                    max = c(ii)
                     idx = ii
 
                 End If
@@ -247,35 +247,35 @@ Public Class Form1
             i += 1
         End While
         'چاپ برای اطمینان سازی از مرتب شدن اعداد
-        For iiii As Integer = 1 To n
-            ListBox7.Items.Add(iiii & "   :  " & c2(iiii))
+        For ii As Integer = 1 To n
+            ListBox7.Items.Add(ii & "   :  " & c2(ii))
         Next
 
         'بخش دوم برنامه اختصاص درایه به سطر ها
 
-        Dim N1(n) As Integer
+        Dim nodeColor(n) As Integer
         Dim m As Integer = 1
         Dim ju As Integer = 1
         While ju <= n
             ' Re-created for each node, so colours marked for one node do not carry to the next.
-            Dim hhh(n) As Boolean
+            Dim used(n) As Boolean
             For k As Integer = 1 To n
                 If (a(c2(ju), k) = 1 Or a(k, c2(ju)) = 1) Then
 
-                    If N1(k) <> 0 Then
-                        hhh(N1(k)) = True
+                    If nodeColor(k) <> 0 Then
+                        used(nodeColor(k)) = True
                         status = True
                     End If
                 End If
             Next
             If status Then
-                ' The smallest colour that no coloured neighbour uses; N1(k) = 0 means node k has
-                ' no colour yet.
+                ' The smallest colour that no coloured neighbour uses; nodeColor(k) = 0 means node
+                ' k has no colour yet.
                 For counter As Integer = 1 To n
 
-                    If hhh(counter) = False Then
+                    If used(counter) = False Then
 
-                        N1(c2(ju)) = counter
+                        nodeColor(c2(ju)) = counter
                         Exit For
                     End If
 
@@ -283,14 +283,14 @@ Public Class Form1
 
             Else
 
-                N1(c2(ju)) = 1
+                nodeColor(c2(ju)) = 1
             End If
 
             ju = ju + 1
 
         End While
         For ii As Integer = 1 To n
-            ListBox8.Items.Add(ii & "   :  " & N1(ii))
+            ListBox8.Items.Add(ii & "   :  " & nodeColor(ii))
 
         Next
 
