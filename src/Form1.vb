@@ -318,36 +318,36 @@ Public Class Form1
         ' Started after the fold, so the time shown leaves it out.
         watch.Start()
         For i As Integer = 1 To n
-            Dim RAG As Integer = 0
+            Dim degree As Integer = 0
             v = 1
             ' The fold keeps each edge in the lower triangle, so edges to lower-numbered nodes are
             ' in row i and those to higher-numbered nodes in column i. With edges 1-3 and 2-3,
             ' c(3) = 2 and c(1) = 1.
             While (v <= n)
                 If a(i, v) = 1 Or a(v, i) = 1 Then
-                    RAG += 1
+                    degree += 1
                 End If
                 v += 1
             End While
-            c(i) = RAG
+            c(i) = degree
         Next
         'مرتب سازی اعداد 
-        Dim max, giy As Integer
+        Dim max, idx As Integer
         Dim checked(n) As Boolean
         Dim k As Integer = 1
         While (k <= n)
             max = 0
-            giy = 0
+            idx = 0
             For j As Integer = 1 To n
                 If max <= c(j) And Not checked(j) Then
                     max = c(j)
-                    giy = j
+                    idx = j
                 End If
             Next
             ' This writes the field c2 that coloring2 reads; Button4 declares its own local c2, so
             ' its order never reaches coloring2.
-            c2(k) = giy
-            checked(giy) = True
+            c2(k) = idx
+            checked(idx) = True
             k += 1
         End While
 
